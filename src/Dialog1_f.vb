@@ -1,0 +1,3 @@
+Public Class Dialog1_f
+    Inherits System.Windows.Forms.Form
+End Class
