@@ -45,8 +45,9 @@ Friend Module TheWindow
     End Sub
 
     ''' <summary>
-    ''' Clicks a button of the window with folder_path pointed at folder. A file dialog that it opens is answered with chosenFile; each
-    ''' message box is read and closed. Returns the caption and text of each message box.
+    ''' Clicks a button of the window with folder_path pointed at folder. A file dialog that it
+    ''' opens is answered with chosenFile; each message box is read and closed. Returns the caption
+    ''' and text of each message box.
     ''' </summary>
     Public Function Click(button As Button, folder As String, Optional chosenFile As String = Nothing) As List(Of String)
         Dim boxes As New List(Of String)
