@@ -15,11 +15,10 @@ Friend Module TheWindow
     Public Sub Open()
         If StartFolder Is Nothing Then
             StartFolder = NewFolder()
-            Dim folder = StartFolder
             Dim shown As New ManualResetEventSlim()
             Dim ui As New Thread(Sub()
                                      Try
-                                         Environment.CurrentDirectory = folder
+                                         Environment.CurrentDirectory = StartFolder
                                          AddHandler WindowsForm2.Shown, Sub()
                                                                             OpenedIn = folder_path
                                                                             shown.Set()
@@ -40,7 +39,6 @@ Friend Module TheWindow
 
     ''' <summary>Runs the steps on the window's thread.</summary>
     Public Sub OnWindow(steps As MethodInvoker)
-        Open()
         WindowsForm2.Invoke(steps)
     End Sub
 
