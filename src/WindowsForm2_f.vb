@@ -56,7 +56,7 @@ Public Partial Class WindowsForm2_f
             ' The message box is modal, so Explorer opens and the bar reaches 100 only after the
             ' user clicks OK.
             MessageBox.Show("[SUCCES] : The Server is Configured" & System.Environment.NewLine & "" & System.Environment.NewLine & "Do this Steps : " & System.Environment.NewLine & "1. execute the launch.exe to launch the server and wait..." & System.Environment.NewLine & "" & System.Environment.NewLine & "[INFO] : There are 2 Windows will be appeared , Don't Close Them" & System.Environment.NewLine & "[INFO] : If you want to close the server just close one of the 2 Windows", "Minecraft Server Configuration", MessageBoxButtons.OK, MessageBoxIcon.Information).ToString()
-            Shell("explorer " & folder_path & "", AppWinStyle.NormalFocus)
+            Shell("explorer """ & folder_path & """", AppWinStyle.NormalFocus)
             progressBar1.Value = 100
         Catch ex As Exception
             ' The progress bar keeps the last value it reached. For example, it stays at 50 when
@@ -77,9 +77,8 @@ Public Partial Class WindowsForm2_f
             icon_filename = openFileDialog1.SafeFileName
             icon_extention = My.Computer.FileSystem.GetFileInfo("" & icon_filename & "").Extension
             ' The dialog filter "*.png*" also lists names like "a.png.bak", so the extension is
-            ' checked again here. The comparison is case-sensitive, so ".PNG" lands in the error
-            ' branch.
-            If icon_extention = ".png" Then
+            ' checked again here, in upper or lower case.
+            If icon_extention.ToLower() = ".png" Then
                 file_path = openFileDialog1.FileName
                 ' True overwrites any server-icon.png already in the folder.
                 My.Computer.FileSystem.CopyFile("" & file_path & "", "" & folder_path & "/server-icon.png", True)
