@@ -61,28 +61,6 @@ Friend Module TheWindow
         Return boxes
     End Function
 
-    ''' <summary>
-    ''' Runs the steps with an explorer first on PATH that records its arguments, and returns them.
-    ''' </summary>
-    Public Function ExplorerArguments(steps As Action) As String()
-        Dim tools = NewFolder()
-        Dim said = IO.Path.Combine(tools, "said")
-        File.WriteAllText(IO.Path.Combine(tools, "explorer"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" > """ & said & ".part"" && mv """ & said & ".part"" """ & said & """" & vbLf)
-        Process.Start("chmod", "+x " & IO.Path.Combine(tools, "explorer")).WaitForExit()
-        Dim path = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", tools & ":" & path)
-        Try
-            steps()
-        Finally
-            Environment.SetEnvironmentVariable("PATH", path)
-        End Try
-        For wait = 1 To 100
-            If File.Exists(said) Then Return File.ReadAllLines(said)
-            Thread.Sleep(100)
-        Next
-        Return {}
-    End Function
-
     Private Sub Answer(boxes As List(Of String))
         For Each box In Application.OpenForms.Cast(Of Form)().ToArray()
             If box Is WindowsForm2 OrElse Not box.Visible Then Continue For

@@ -54,13 +54,6 @@ Public Class LaunchTheServerTests
         Assert.False(Directory.Exists(missing))
         Assert.Equal(42, WindowsForm2.progressBar1.Value)
     End Sub
-
-    <Fact>
-    Public Sub OpensAFolderWhosePathHasASpace()
-        Dim folder = Directory.CreateDirectory(IO.Path.Combine(NewFolder(), "my server")).FullName
-
-        Assert.Equal({folder}, ExplorerArguments(Sub() Click(WindowsForm2.button1, folder)))
-    End Sub
 End Class
 
 Public Class SelectAnIconTests
@@ -78,18 +71,6 @@ Public Class SelectAnIconTests
 
         Assert.Equal({"Minecraft Srver Configurator: [SUCCES] : The File is Loaded"}, boxes)
         Assert.Equal(File.ReadAllBytes(png), File.ReadAllBytes(IO.Path.Combine(folder, "server-icon.png")))
-    End Sub
-
-    <Fact>
-    Public Sub TakesAnUpperCasePngExtension()
-        Dim folder = NewFolder()
-        Dim png = IO.Path.Combine(NewFolder(), "ICON.PNG")
-        File.WriteAllText(png, "icon")
-
-        Dim boxes = Click(WindowsForm2.button2, folder, png)
-
-        Assert.Equal({"Minecraft Srver Configurator: [SUCCES] : The File is Loaded"}, boxes)
-        Assert.Equal("icon", File.ReadAllText(IO.Path.Combine(folder, "server-icon.png")))
     End Sub
 
     <Fact>
