@@ -1,4 +1,4 @@
-Public Module VARIABLES_AZERTY_ABCDE_ALPHA_BETA_DELTA_FORMS_SOFTWAREZATOR_VARIABLES
+Public Module SOFTWAREZATOR_FORMS
 ''' <summary>
 ''' Each window is created once, on first use, then shared.
 ''' </summary>

@@ -1,12 +1,12 @@
 Imports System.IO
 
-Public Module VARIABLES_AZERTY_ABCDE_ALPHA_BETA_DELTA_SOFTWAREZATOR_VARIABLES
+Public Module SOFTWAREZATOR_VARIABLES
 
 
 ''' <summary>
 ''' Typed as String but, like the other fields, Nothing until assigned.
 ''' </summary>
-Public VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES As String
+Public SOFTWAREZATOR_CURRENT_PLUGIN As String
 
 ''' <summary>
 ''' Fields declared without As are Object and hold Nothing until some code assigns them.
