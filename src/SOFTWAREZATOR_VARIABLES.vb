@@ -62,7 +62,7 @@ Public max_build_tall
 
 Public function_permission_level
 
-Public cracked
+Public online_mode
 Public state_cracked_yes
 
 Public world_type
